@@ -15,16 +15,16 @@ Public Class FormAbout
     Public Sub Start()
 
         lnkMail.Links.Clear()
-        lnkMail.Links.Add(0, 0, "mailto:" & lnkMail.Text)
+        lnkMail.Links.Add(0, lnkMail.Text.Length, "mailto:" & lnkMail.Text)
 
         lnkWebSite.Links.Clear()
-        lnkWebSite.Links.Add(0, 0, lnkWebSite.Text)
+        lnkWebSite.Links.Add(0, lnkWebSite.Text.Length, lnkWebSite.Text)
 
         lnkTimeToRace.Links.Clear()
-        lnkTimeToRace.Links.Add(0, 0, lnkTimeToRace.Text)
+        lnkTimeToRace.Links.Add(0, lnkTimeToRace.Text.Length, lnkTimeToRace.Text)
 
         lnkFacebook.Links.Clear()
-        lnkFacebook.Links.Add(0, 0, "https://www.facebook.com/example.page")
+        lnkFacebook.Links.Add(0, lnkFacebook.Text.Length, "https://www.facebook.com/example.page")
 
         ShowDialog()
     End Sub
