@@ -84,9 +84,9 @@ Public Module ModMain
             ' GetValues and GetNames are both ordered by underlying value, so index x pairs each
             ' name with its own value.
             Dim values As Array = [Enum].GetValues(enumType)
-            Dim enumTypeValue As Array = [Enum].GetNames(enumType)
+            Dim enumNames As Array = [Enum].GetNames(enumType)
             For x As Integer = 0 To values.Length - 1
-                Dim str As String = enumTypeValue(x)
+                Dim str As String = enumNames(x)
                 If str.Contains("_") Then
                     str = str.Replace("_", " ").Trim
                 Else
